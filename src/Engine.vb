@@ -168,7 +168,7 @@ Module Engine
         End If
 
         ' Timer returns seconds, and the elapsed time is shown to three decimals.
-        ET = Timer
+        ET = DateAndTime.Timer
         F1.LV.Hide()
         F1.go = True
         XI = getXnum()
@@ -215,7 +215,7 @@ Module Engine
 
                 RunTest(XI, YI, ZI, TSD, TED, TMT, SCBTemp, SymVarConvert, TradeFee, SV)
                 F1.Cursor = Cursors.Arrow
-                ET = Timer - ET
+                ET = DateAndTime.Timer - ET
                 F1.Panel2.Text = "Status: Complete: " & Format(ET, "##0.000") & " Seconds"
                 ' Chance of gain is gains divided by total trades. For example, 30 gains in 120
                 ' trades shows 25.00%.
