@@ -91,7 +91,9 @@ Module Engine
             SymCount = SymCount + 1
         Next
 
-        RunTestCL(XI, YI, ZI, TSD, TED, TMT, bagTemp, SymVarConvert, SV, CS)
+        ' The engine reads the chunk size from the form, as for a test run from the window.
+        F1.ChunkSizeTB.Text = CS
+        RunTestCL(XI, YI, ZI, TSD, TED, TMT, bagTemp, SymVarConvert, TradeFee, SV)
 
         ' The results are taken from the form labels, so RunTestCL must have filled them before
         ' this point.
@@ -402,6 +404,9 @@ STEPTHREE:
         ' the wizard values must be written back to them first.
         With F1
 
+            .XCB.Text = XI
+            .YCB.Text = YI
+            .ZCB.Text = ZI
             .MCB1.Text = TSD.Month
             .MCB2.Text = TED.Month
             .DCB1.Text = TSD.Day

@@ -170,7 +170,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub MenuItem6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+    Private Sub MenuItem6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem6.Click, LoadAnalysisButton.Click
         OpenFileDialog.ShowDialog()
     End Sub
 

@@ -129,7 +129,7 @@ Partial Public Class Form1
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         ' Opens the manual in the program associated with .html files; Process.Start throws if the
         ' file is missing.
-        System.Diagnostics.Process.Start(Application.StartupPath & "\Manual\manual.html")
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "Manual", "manual.html"))
     End Sub
 
 End Class

@@ -71,14 +71,15 @@ Namespace ADODB
         End Function
 
         ' Binds the parameters in order to the ? marks and reads every row at once. Dates are bound
-        ' as yyyy-MM-dd text, the form DAT stores them in, so they compare exactly.
+        ' as yyyy-MM-dd text, the form DAT stores them in, so they compare exactly; text loses its
+        ' trailing blanks, which fixed-length strings bring along, as they count for nothing there.
         Public Function Execute() As Recordset
             Dim Cmd As SqliteCommand = ActiveConnection.Sqlite.CreateCommand()
             Dim P As Parameter
             Cmd.CommandText = CommandText
             For Each P In Parameters
                 Dim Bound As New SqliteParameter
-                If P.Type = DataTypeEnum.adDate Then Bound.Value = CDate(P.Value).ToString("yyyy-MM-dd") Else Bound.Value = P.Value
+                If P.Type = DataTypeEnum.adDate Then Bound.Value = CDate(P.Value).ToString("yyyy-MM-dd") Else Bound.Value = RTrim(P.Value)
                 Cmd.Parameters.Add(Bound)
             Next
             Dim Reader As SqliteDataReader = Cmd.ExecuteReader()

@@ -22,8 +22,8 @@ Module Helpers
         Return F
     End Function
 
-    ' Runs Action and answers each modal window that it opens, in turn, with the next of Replies; a
-    ' message box that no reply is left for is closed with OK. Gives back the message boxes' texts.
+    ' Runs Action and answers each modal window that it opens: a message box with OK, any other
+    ' window with the next of Replies, or Cancel when none is left. Gives back the messages shown.
     Function Answer(ByVal Action As Action, ByVal ParamArray Replies() As Action(Of Form)) As List(Of String)
         Dim Texts As New List(Of String)
         Dim Reply As Integer = 0
@@ -31,16 +31,18 @@ Module Helpers
         Dim Ticker As New Timer
         Ticker.Interval = 50
         AddHandler Ticker.Tick, Sub()
-                                    For Each F As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                        If F.Modal AndAlso F.Visible AndAlso F IsNot Last Then
-                                            Last = F
-                                            Dim Text As Reflection.FieldInfo = F.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                            If Text IsNot Nothing Then Texts.Add(Text.GetValue(F))
-                                            If Reply < Replies.Length Then
-                                                Replies(Reply)(F)
+                                    For Each W As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                        If W.Modal AndAlso W.Visible AndAlso W IsNot Last Then
+                                            Last = W
+                                            Dim Message As Reflection.FieldInfo = W.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            If Message IsNot Nothing Then
+                                                Texts.Add(Message.GetValue(W))
+                                                W.DialogResult = DialogResult.OK
+                                            ElseIf Reply < Replies.Length Then
                                                 Reply += 1
+                                                Replies(Reply - 1)(W)
                                             Else
-                                                F.DialogResult = DialogResult.OK
+                                                W.DialogResult = DialogResult.Cancel
                                             End If
                                         End If
                                     Next
