@@ -28,19 +28,22 @@ Module Helpers
         Dim Texts As New List(Of String)
         Dim Reply As Integer = 0
         Dim Last As Form = Nothing
+        Dim Before() As Form = Application.OpenForms.Cast(Of Form).ToArray
         Dim Ticker As New Timer
         Ticker.Interval = 50
         AddHandler Ticker.Tick, Sub()
                                     For Each W As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                        If W.Modal AndAlso W.Visible AndAlso W IsNot Last Then
+                                        If W.Modal AndAlso W.Visible AndAlso W IsNot Last AndAlso Not Before.Contains(W) Then
                                             Last = W
                                             Dim Message As Reflection.FieldInfo = W.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                             If Message IsNot Nothing Then
                                                 Texts.Add(Message.GetValue(W))
                                                 W.DialogResult = DialogResult.OK
                                             ElseIf Reply < Replies.Length Then
+                                                ' Posted, so that a window the reply opens runs its
+                                                ' own loop outside this tick.
+                                                W.BeginInvoke(Replies(Reply), W)
                                                 Reply += 1
-                                                Replies(Reply - 1)(W)
                                             Else
                                                 W.DialogResult = DialogResult.Cancel
                                             End If
@@ -54,6 +57,34 @@ Module Helpers
             Ticker.Dispose()
         End Try
         Return Texts
+    End Function
+
+    ' The private field Name of a common dialog, which draws its own window here.
+    Function Part(ByVal Dialog As CommonDialog, ByVal Name As String) As Object
+        Dim T As Type = Dialog.GetType
+        While T.GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) Is Nothing
+            T = T.BaseType
+        End While
+        Return T.GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog)
+    End Function
+
+    ' Types Name into an open file dialog and presses its Save or Open button.
+    Sub Choose(ByVal Dialog As FileDialog, ByVal Name As String)
+        CType(Part(Dialog, "fileNameComboBox"), ComboBox).Text = Name
+        CType(Part(Dialog, "openSaveButton"), Button).PerformClick()
+    End Sub
+
+    ' Types Reply into an open input box and presses OK.
+    Sub Reply(ByVal Box As Form, ByVal Text As String)
+        Box.Controls.OfType(Of TextBox).Single.Text = Text
+        Box.Controls.OfType(Of Button).Single(Function(B) B.Text = "OK").PerformClick()
+    End Sub
+
+    ' A new empty folder for the files that a test saves.
+    Function NewFolder() As String
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath, "sqp-" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(Folder)
+        Return Folder
     End Function
 
 End Module
