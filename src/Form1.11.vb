@@ -106,6 +106,8 @@ Partial Public Class Form1
             TC.Enabled = False
             CommandLine(CMND)
             Application.Exit()
+            ' Under Mono the closed form would still be shown after this, so the run ends here.
+            Environment.Exit(0)
         End If
     End Sub
 

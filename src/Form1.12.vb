@@ -127,9 +127,9 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
-        ' Opens the manual in the program associated with .html files; Process.Start throws if the
-        ' file is missing.
-        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "Manual", "manual.html"))
+        ' Opens the manual in the desktop's browser through xdg-open; Process.Start throws if
+        ' xdg-open is missing.
+        System.Diagnostics.Process.Start("xdg-open", IO.Path.Combine(Application.StartupPath, "Manual", "manual.html"))
     End Sub
 
 End Class

@@ -156,4 +156,27 @@ Public Class MenuTests
         F.Close()
     End Sub
 
+    ' Help > Launch Help hands Manual/manual.html in the program folder to the desktop's opener.
+    <Fact> Public Sub LaunchHelpOpensTheManual()
+        Dim F As SQP.Form1 = Start()
+        Dim Folder As String = NewFolder()
+        Dim Opened As String = IO.Path.Combine(Folder, "opened")
+        Try
+            IO.File.WriteAllText(IO.Path.Combine(Folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > " & Opened & vbLf)
+            Process.Start("chmod", "+x " & IO.Path.Combine(Folder, "xdg-open")).WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", Folder & ":" & Environment.GetEnvironmentVariable("PATH"))
+            F.MenuItem3.PerformClick()
+            Dim Waited As Integer = 0
+            While Not IO.File.Exists(Opened) And Waited < 100
+                Threading.Thread.Sleep(100)
+                Waited += 1
+            End While
+            Dim Manual As String = IO.File.ReadAllText(Opened).Trim
+            Assert.Equal(IO.Path.Combine(Application.StartupPath, "Manual", "manual.html"), Manual)
+            Assert.Contains("<h1>SQP manual</h1>", IO.File.ReadAllText(Manual))
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
 End Class
