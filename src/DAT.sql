@@ -1,8 +1,8 @@
 -- The quote database DAT, made into the file at build with sqlite3.
 -- Full holds SAMPLE MSFT daily prices, not real quotes: a fixed pseudo-random walk over the weekdays
 -- of 1/1/1985 to 12/31/2003, with a drop of 6% on about one day in fifty.
-CREATE TABLE Full (Symbol TEXT, DDate DATETIME, Price DOUBLE);
-CREATE INDEX FullSymbolDate ON Full (Symbol, DDate);
+CREATE TABLE Full (Symbol TEXT, DDate DATETIME, Price DOUBLE -- sample figures, not real quotes
+);
 CREATE TABLE SymbolList (Symbol TEXT);
 INSERT INTO SymbolList VALUES ('MSFT');
 WITH RECURSIVE Walk (D, Seed, Price) AS (
