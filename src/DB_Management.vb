@@ -27,9 +27,10 @@ Module DB_Management
 
         Dim BytesRead As Long
         Dim WriteStream As New System.IO.FileStream(DestinationDirectory & "\" & filename, FileMode.OpenOrCreate)
-        Dim RequestURL As System.Net.WebRequest = System.Net.WebRequest.Create(UrlDirectory & filename)
+        Dim RequestURL As System.Net.WebRequest
 
         Try
+            RequestURL = System.Net.WebRequest.Create(UrlDirectory & filename)
 
             Dim ReadStream As System.IO.Stream = RequestURL.GetResponse().GetResponseStream
             ' ContentLength is -1 when the server sends no length, and the status text then shows
@@ -130,7 +131,13 @@ Module DB_Management
                 ' turns Nothing into an empty string.
                 cmd.Parameters.Append(cmd.CreateParameter("NewSymbol", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, Math.Max(1, Len(TempRecord.NewSymbol)), "" & TempRecord.NewSymbol))
                 cmd.Parameters.Append(cmd.CreateParameter("OldSymbol", DataTypeEnum.adVarWChar, ParameterDirectionEnum.adParamInput, Math.Max(1, Len(TempRecord.OldSymbol)), "" & TempRecord.OldSymbol))
-                cmd.Execute()
+                Try
+                    cmd.Execute()
+                Catch ex As Exception
+                    FileClose(2)
+                    FileClose(3)
+                    Throw
+                End Try
                 TempRecord.Completed = True
                 ' Each record is marked done right after its UPDATE, so a later run skips it.
                 FilePut(2, TempRecord, index)

@@ -156,6 +156,7 @@ Module Engine
             SymCount = SymCount + 1
         Else
             MsgBox("Please select the symbols to trade with in Step 4. (Entire Active Symbol List or Single Symbol)")
+            F1.Cursor = Cursors.Arrow
             Exit Sub
         End If
 
@@ -197,7 +198,7 @@ Module Engine
             ' Equal dates are rejected, so a test always spans at least two distinct dates.
             If TSD >= TED Then
                 MsgBox("Starting Date must come before Finish Date!")
-            ElseIf CDbl(F1.ChunkSizeTB.Text) < 0.01 Or CDbl(F1.ChunkSizeTB.Text) > 1000000 Then
+            ElseIf Not IsNumeric(F1.ChunkSizeTB.Text) OrElse (CDbl(F1.ChunkSizeTB.Text) < 0.01 Or CDbl(F1.ChunkSizeTB.Text) > 1000000) Then
                 MsgBox("Chunk size must be greater than 0 and less than 1,000,000")
             Else
 
@@ -205,17 +206,17 @@ Module Engine
                     TradeFee = CDbl(F1.TradeFeeTB.Text)
                 Catch o As Exception
                     MsgBox("Error interpreting Trade Fee. Please enter a valid number.")
-                    Exit Sub
+                    GoTo INCOMPLETE
                 End Try
 
                 Try
                     SV = CDbl(F1.SpreadTB.Text)
                 Catch p As Exception
                     MsgBox("Error interpreting Spread. Please enter a valid number.")
-                    Exit Sub
+                    GoTo INCOMPLETE
                 End Try
 
-                RunTest(XI, YI, ZI, TSD, TED, TMT, SCBTemp, SymVarConvert, TradeFee, SV)
+                If Not RunTest(XI, YI, ZI, TSD, TED, TMT, SCBTemp, SymVarConvert, TradeFee, SV) Then GoTo INCOMPLETE
                 F1.Cursor = Cursors.Arrow
                 ET = DateAndTime.Timer - ET
                 F1.Panel2.Text = "Status: Complete: " & Format(ET, "##0.000") & " Seconds"
@@ -240,12 +241,14 @@ Module Engine
                 End If
                 F1.LV.Show()
                 ' The run succeeded, so this exit skips the "Incomplete" status below. That status
-                ' is reached only when validation fails.
+                ' is reached when validation fails or the run finds nothing to test.
                 Exit Sub
 
             End If
         End If
 
+INCOMPLETE:
+        F1.LV.Show()
         F1.Cursor = Cursors.Arrow
         F1.Panel2.Text = "Status: Incomplete - Fix Errors"
 
@@ -368,8 +371,8 @@ STEPTHREE:
             End If
 
             If TW5.R1.Checked = True Then TMT = HelperClasses.MoneyManagementType.Million
-            If TW5.R2.Checked = True Then TMT = HelperClasses.MoneyManagementType.MillionPer
-            If TW5.R3.Checked = True Then TMT = HelperClasses.MoneyManagementType.TenKPer
+            If TW5.R2.Checked = True Then TMT = HelperClasses.MoneyManagementType.TenKPer
+            If TW5.R3.Checked = True Then TMT = HelperClasses.MoneyManagementType.MillionPer
             If TW5.MoneyCheck5.Checked = True Then
                 IsMaxout = True
             Else
@@ -417,10 +420,10 @@ STEPTHREE:
             If TMT = HelperClasses.MoneyManagementType.Million Then
                 F1.MoneyCheck1.Checked = True
             End If
-            If TMT = HelperClasses.MoneyManagementType.MillionPer Then
+            If TMT = HelperClasses.MoneyManagementType.TenKPer Then
                 F1.MoneyCheck2.Checked = True
             End If
-            If TMT = HelperClasses.MoneyManagementType.TenKPer Then
+            If TMT = HelperClasses.MoneyManagementType.MillionPer Then
                 F1.MoneyCheck3.Checked = True
             End If
             F1.ChunkSizeTB.Text = CS

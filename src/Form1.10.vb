@@ -374,14 +374,14 @@ Partial Public Class Form1
         '
         Me.ASLSaveFileDialog.FileName = "NoName.asl"
         Me.ASLSaveFileDialog.Filter = "ASL files (*.asl)|*.asl"
-        Me.ASLSaveFileDialog.InitialDirectory = "Application.startuppath"
+        Me.ASLSaveFileDialog.InitialDirectory = Application.StartupPath
         Me.ASLSaveFileDialog.Title = "Save Active Symbol List"
         '
         'ASLOpenFileDialog
         '
         Me.ASLOpenFileDialog.DefaultExt = "sqp"
         Me.ASLOpenFileDialog.Filter = "ASL files (*.asl)|*.asl"
-        Me.ASLOpenFileDialog.InitialDirectory = "Application.startuppath"
+        Me.ASLOpenFileDialog.InitialDirectory = Application.StartupPath
         Me.ASLOpenFileDialog.Title = "Load Active Symbol List"
         '
         'Form1

@@ -18,15 +18,18 @@ Partial Public Class Form1
 
         If SqpCFG("REMEMBERTRADESETTINGS").ToUpper = "TRUE" Then
             ' The day, month and year boxes must hold numbers that form a real date; New Date
-            ' rejects combinations such as day 30 in February.
+            ' rejects combinations such as day 30 in February, and the dates saved before stay.
             Dim s1, s2 As Date
-            s1 = New Date(CInt(YCB1.Text), CInt(MCB1.Text), CInt(DCB1.Text))
-            s2 = New Date(CInt(YCB2.Text), CInt(MCB2.Text), CInt(DCB2.Text))
-            ' Date.ToString writes in the current culture's format, e.g. 5/17/2000 12:00:00 AM
-            ' under en-US.
-            SqpCFG("RTSSTARTDATE", s1.ToString)
+            Try
+                s1 = New Date(CInt(YCB1.Text), CInt(MCB1.Text), CInt(DCB1.Text))
+                s2 = New Date(CInt(YCB2.Text), CInt(MCB2.Text), CInt(DCB2.Text))
+                ' Date.ToString writes in the current culture's format, e.g. 5/17/2000 12:00:00 AM
+                ' under en-US.
+                SqpCFG("RTSSTARTDATE", s1.ToString)
 
-            SqpCFG("RTSFINISHDATE", s2.ToString)
+                SqpCFG("RTSFINISHDATE", s2.ToString)
+            Catch ex As Exception
+            End Try
             SqpCFG("RTSTESTNUM", CStr(TestNum))
             SqpCFG("YCB", YCB.Text)
             SqpCFG("ZCB", ZCB.Text)
@@ -156,12 +159,12 @@ Partial Public Class Form1
 
     Private Sub SaveFileDialog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog.FileOk
 
-        ' The extension is the text after the last dot, compared case-sensitively; only lower-case
-        ' "txt" and "sqp" write a file. A name without a dot is compared whole.
+        ' The extension is the text after the last dot, in any case; only "txt" and "sqp" write a
+        ' file. A name without a dot is compared whole.
         Dim spltest As String() = Split(sender.filename, ".")
-        If spltest(UBound(spltest)) = "txt" Then
+        If LCase(spltest(UBound(spltest))) = "txt" Then
             StringSave(sender.filename)
-        ElseIf spltest(UBound(spltest)) = "sqp" Then
+        ElseIf LCase(spltest(UBound(spltest))) = "sqp" Then
             SQPSave(sender.filename)
         End If
 
@@ -186,9 +189,9 @@ Partial Public Class Form1
 
     Private Sub ClearList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearList.Click
         Dim fs As New Scripting.FileSystemObjectClass
-        ' The relative name resolves against the current directory, and DeleteFile raises an error
-        ' when the file is missing.
-        fs.DeleteFile("ActiveSymbolList.txt")
+        ' The relative name resolves against the current directory. DeleteFile raises an error
+        ' when the file is missing, so a missing file is left as it is.
+        If fs.FileExists("ActiveSymbolList.txt") Then fs.DeleteFile("ActiveSymbolList.txt")
 
         ' ListView.Clear also removes the columns, so the column header is added back.
         ActiveSymbolListView.Clear()

@@ -17,13 +17,13 @@ Partial Public Class Form1
     ''' window neither repaints nor answers input until it returns, so short waits only. A Declare
     ''' with no access modifier is Public, so other forms can call this too.
     ''' </summary>
-    Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+    Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
     ''' <summary>
     ''' Stops the given window from redrawing until this is called again with zero. Only one window
     ''' in the system can be locked at a time. Every path that locks, including error paths, must
     ''' unlock, or the window stays frozen on screen.
     ''' </summary>
-    Private Declare Function LockWindowUpdate Lib "user32" (ByVal hwndLock As Long) As Long
+    Private Declare Function LockWindowUpdate Lib "user32" (ByVal hwndLock As IntPtr) As Integer
 
 
     ''' <summary>

@@ -92,7 +92,7 @@ Module Interface_Updates
                         Marr(CurrentDay) = Darr(ch) : CurrentDay += 1 : F1.C1.DataGrid.RowLabel(i, 1) = "" 'cdbl(column label)  i did change this
                     Else : F1.C1.DataGrid.RowLabel(i, 1) = ""
                     End If
-                    If ch / max * 100 >= i Then Bar(percent) : pan("Status: Populating Chart ", percent) : percent += 1
+                    If ch / max * 100 >= percent Then Bar(percent) : pan("Status: Populating Chart ", percent) : percent += 1
                     i += 1 : End If : ch += 1
             End While
             ' Labels sit 5 rows before each sampled row: Marr(1) to Marr(10) go to rows 25, 55 ...
@@ -226,7 +226,7 @@ Module Interface_Updates
                 Else : F1.C1.DataGrid.RowLabel(i + 1, 1) = ""
 
                 End If
-                If dhpoints(i) / max * 100 >= i + 1 Then Bar(percent) : pan("Status: Populating Chart ", percent) : percent += 1
+                If dhpoints(i) / max * 100 >= percent Then Bar(percent) : pan("Status: Populating Chart ", percent) : percent += 1
                 i += 1
             End While
             ' Same label layout as SetChart: Marr(1) to Marr(10) go to rows 25, 55 ... 295.
@@ -308,7 +308,7 @@ Module Interface_Updates
         ElseIf max <= 500 Then
             setyaxis = 500 : F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdY).ValueScale.Maximum = 500
 
-        Else : setyaxis = 10
+        Else : setyaxis = max : F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdY).ValueScale.Maximum = max
         End If
         Return setyaxis
     End Function
@@ -384,7 +384,7 @@ Module Interface_Updates
                 Else : F1.C1.DataGrid.RowLabel(i + 1, 1) = ""
 
                 End If
-                If dhpoints(i) / max * 100 >= i + 1 Then pan("Status: Populating Chart ", percent) : percent += 1
+                If dhpoints(i) / max * 100 >= percent Then pan("Status: Populating Chart ", percent) : percent += 1
                 i += 1
             End While
             i = 1 : y = 25 ' main code for labels

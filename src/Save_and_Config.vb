@@ -21,9 +21,9 @@ Module Save_and_Config
         End If
         Dim ST As New HelperClasses.Stoken
         Dim X As Integer = 0
-        ' Holds at most 52 lines, indices 0 to 51.
+        ' Holds at most 52 lines, indices 0 to 51; lines after those are not read.
         Dim Strings(51) As String
-        While Not EOF(2)
+        While Not EOF(2) And X < 52
             Strings(X) = LineInput(2)
             X = X + 1
         End While
@@ -46,7 +46,7 @@ Module Save_and_Config
         End If
         ' The loaded list is copied to ActiveSymbolList.txt, replacing the previous copy.
         Dim FSO As New Scripting.FileSystemObject
-        FSO.DeleteFile("ActiveSymbolList.txt", False)
+        If FSO.FileExists("ActiveSymbolList.txt") Then FSO.DeleteFile("ActiveSymbolList.txt", False)
         FileOpen(1, "ActiveSymbolList.txt", OpenMode.Output)
         C = 0
         While C < X
@@ -232,9 +232,9 @@ Module Save_and_Config
         Dim K As Integer
         Dim I As Integer = 1
         Dim Q As Integer = F1.LV.Items.Count
-        ' The column count is taken from row 2, so the list needs at least three rows. Row 0 is
+        ' The column count is taken from row 1, so the list needs at least two rows. Row 0 is
         ' skipped.
-        Dim W As Integer = F1.LV.Items(2).SubItems.Count
+        Dim W As Integer = F1.LV.Items(1).SubItems.Count
         Dim S As String = "Date".PadRight(14, " ") + "Price".PadRight(14, " ") + _
         "Change".PadRight(14, " ") + "Bought".PadRight(14, " ") + "Sold".PadRight(14, " ") + "Profit".PadRight(14, " ") + vbCrLf
         While I < Q
@@ -262,7 +262,7 @@ Module Save_and_Config
         Dim I As Integer = 1
         Dim Q As Integer = F1.LV.Items.Count
         ' Same layout as BuildStringForSave, but each row is written to the file as it is built.
-        Dim W As Integer = F1.LV.Items(2).SubItems.Count
+        Dim W As Integer = F1.LV.Items(1).SubItems.Count
         Dim K As Integer
         Dim S As String
         T.WriteLine("Date".PadRight(14, " ") + "Price".PadRight(14, " ") + "Change".PadRight(14, " ") + "Bought".PadRight(14, " ") + "Sold".PadRight(14, " ") + "Profit".PadRight(14, " "))

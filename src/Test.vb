@@ -200,7 +200,10 @@ Module Test
     Public FiveDayDown As String
     Public FiveDayDownPerc As String
   End Class
-  Public Sub RunTest(ByVal pDownDays As Integer, ByVal pHoldDays As Integer, ByVal pDownPercent As Double, ByVal pStartDate As Date, ByVal pFinishDate As Date, ByVal pMoneyType As MoneyManagementType, ByRef pSymbols As Collection, ByRef pSymbolNumbers As Collection, ByVal pFee As Double, ByVal pSpread As Double)
+  ''' <summary>
+  ''' Returns False, after its message, when there are no symbols or no quotes to test.
+  ''' </summary>
+  Public Function RunTest(ByVal pDownDays As Integer, ByVal pHoldDays As Integer, ByVal pDownPercent As Double, ByVal pStartDate As Date, ByVal pFinishDate As Date, ByVal pMoneyType As MoneyManagementType, ByRef pSymbols As Collection, ByRef pSymbolNumbers As Collection, ByVal pFee As Double, ByVal pSpread As Double) As Boolean
     SymbolNumbers = pSymbolNumbers
     DownDays = pDownDays
     HoldDays = pHoldDays
@@ -211,9 +214,11 @@ Module Test
     Fee = pFee
     Spread = pSpread
     FillSymbolArray(pSymbols)
+    If NumOfSymbols = 0 Then Return False
     InitializeStuff()
     InitStocks()
     FillQuoteArray()
+    If TheData.Count = 0 Then Return False
     TotalDays = TheData.Count
     SetPanel1("Performing Analysis")
     For Each SD In TheData
@@ -237,7 +242,8 @@ Module Test
     F1.StatLeft.Enabled = True
     F1.statMid.Enabled = True
     F1.StatRight.Enabled = True
-  End Sub
+    Return True
+  End Function
   Public Sub RunTestCL(ByVal pDownDays As Integer, ByVal pHoldDays As Integer, ByVal pDownPercent As Double, ByVal pStartDate As Date, ByVal pFinishDate As Date, ByVal pMoneyType As MoneyManagementType, ByRef pSymbols As Collection, ByRef pSymbolNumbers As Collection, ByVal pFee As Double, ByVal pSpread As Double)
     SymbolNumbers = pSymbolNumbers
     DownDays = pDownDays
@@ -249,9 +255,11 @@ Module Test
     Fee = pFee
     Spread = pSpread
     FillSymbolArray(pSymbols)
+    If NumOfSymbols = 0 Then Exit Sub
     InitializeStuff()
     InitStocks()
     FillQuoteArray()
+    If TheData.Count = 0 Then Exit Sub
     TotalDays = TheData.Count
     SetPanel1("Performing Analysis")
     For Each SD In TheData
@@ -298,12 +306,12 @@ Module Test
           .TotalDaysDown = 0
           .TotalDaysUp = 0
           .TotalDaysUnchanged = 0
-          .HighPrice = 0
-          .LowPrice = 99999999999.0#
-          .PriceTotal = 0
-          .PriceDays = 0
-          .LowPriceDate = Nothing
-          .HighPriceDate = Nothing
+          .HighPrice = .CurPrice
+          .LowPrice = .CurPrice
+          .PriceTotal = .CurPrice
+          .PriceDays = 1
+          .LowPriceDate = SD.TheDate
+          .HighPriceDate = SD.TheDate
           .StartDate = SD.TheDate
           .FinishDate = SD.TheDate
           .ADVTotal = 0
@@ -460,7 +468,7 @@ Module Test
   Public Sub SellAll()
     Dim TSaleAmount As Double, T As Trade2
     For Each T In Trades
-      TSaleAmount = T.getShares * T.getBuy
+      TSaleAmount = T.getShares * (Stocks(SymbolNumbers.Item(T.getSymbol)).CurPrice - Spread) - (Fee * 2)
       Cash += TSaleAmount
       UpdateTradeStats(TSaleAmount, T)
     Next
@@ -488,6 +496,11 @@ Module Test
     Cmd.CommandText = Query
     Cmd.CommandType = ADODB.CommandTypeEnum.adCmdText
     TDataSet = Cmd.Execute()
+    If TDataSet.BOF Then
+      MsgBox("Error - No quotes for the selected symbols in this time span. Please select another time span.")
+      TheData = New Queue
+      Exit Sub
+    End If
     Results = TDataSet.GetRows
     RAllData = New Hashtable
     Bar(0)
@@ -774,6 +787,8 @@ Module Test
           T.WorstYearlyGrowth = FormatPercent(TCount) & " (" & Stocks(i).StartDate.Year & ")"
           T.OverallGrowth = FormatPercent(TCount)
         Else
+          ' The last year has no new year after it, so it is added here.
+          AddYearInfo(Stocks(i))
           For Each TT In Stocks(i).Years
             If TT.GrowthPercent > BestY Then
               BestY = TT.GrowthPercent

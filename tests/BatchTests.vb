@@ -28,6 +28,9 @@ Public Class BatchTests
             Assert.Equal("Worst Trade (profit):" & F.Label70.Text, Lines(6))
             Assert.Equal("Funds Finish Value:" & F.Label78.Text, Lines(15))
             Assert.Equal(21, Lines.Length)
+            ' An empty symbol list stops the run after its message.
+            IO.File.WriteAllText(IO.Path.Combine(Folder, "symbols.txt"), "")
+            Assert.Equal({"Error - No Symbols selected for analysis. Please select atleast 1 symbol."}, Answer(Sub() SQP.Engine.CommandLine({"SQP.exe", Settings, Results})))
         Finally
             F.Close()
         End Try

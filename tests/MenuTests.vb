@@ -29,6 +29,17 @@ Public Class MenuTests
             Assert.Equal({"In the trial version, only the symbol MSFT is activated. The Standard and Pro Versions have more than 5,000 symbols in the database."}, Texts)
             Assert.Equal("2", F.XCB.Text)
             Assert.Equal(Rows, F.LV.Items.Count)
+            ' Two rows, a buy and its sale, saved under an upper-case extension.
+            F.Button6.PerformClick()
+            F.XCB.Text = "1"
+            F.ZCB.Text = "1"
+            F.MCB2.Text = "1"
+            F.DCB2.Text = "5"
+            F.YCB2.Text = "1985"
+            F.LoadStock2.PerformClick()
+            Assert.Equal(2, F.LV.Items.Count)
+            Answer(Sub() F.MenuItem4.PerformClick(), Sub(W) Choose(F.SaveFileDialog, IO.Path.Combine(Folder, "two.TXT")))
+            Assert.StartsWith("Sell          MSFT", IO.File.ReadAllLines(IO.Path.Combine(Folder, "two.TXT"))(1))
         Finally
             F.Close()
         End Try
@@ -74,6 +85,14 @@ Public Class MenuTests
             Assert.True(F.MoneyCheck2.Checked)
             Assert.False(F.MoneyCheck1.Checked)
             Assert.False(F.LV.GridLines)
+            ' A day the month lacks keeps the dates saved before; the rest is still saved.
+            F.MCB2.Text = "2"
+            F.DCB2.Text = "30"
+            F.XCB.Text = "4"
+            F.Close()
+            F = New SQP.Form1
+            F.Show()
+            Assert.Equal({"4", "2", "15", "12", "31"}, {F.XCB.Text, F.MCB1.Text, F.DCB1.Text, F.MCB2.Text, F.DCB2.Text})
         Finally
             F.Close()
         End Try

@@ -96,6 +96,7 @@ Public Class PerformTestTests
                 New Object() {F.YCB1, "1984", "Error: Select a year to start on."},
                 New Object() {F.YCB1, "2004", "Starting Date must come before Finish Date!"},
                 New Object() {F.ChunkSizeTB, "0.001", "Chunk size must be greater than 0 and less than 1,000,000"},
+                New Object() {F.ChunkSizeTB, "", "Chunk size must be greater than 0 and less than 1,000,000"},
                 New Object() {F.TradeFeeTB, "seven", "Error interpreting Trade Fee. Please enter a valid number."},
                 New Object() {F.SpreadTB, "", "Error interpreting Spread. Please enter a valid number."}}
             For Each C() As Object In Cases
@@ -104,8 +105,20 @@ Public Class PerformTestTests
                 Dim Texts As List(Of String) = Answer(Sub() F.LoadStock2.PerformClick())
                 Assert.Contains(CStr(C(2)), Texts)
                 Assert.Equal(0, F.LV.Items.Count)
+                Assert.Equal("Status: Incomplete - Fix Errors", F.Panel2.Text)
+                Assert.Equal(Cursors.Arrow, F.Cursor)
                 Box.Text = Was
             Next
+            F.TC.SelectedTab = F.TabPage6
+            Assert.True(F.LV.Visible)
+            F.TC.SelectedTab = F.TabPage0
+            ' A Saturday to a Sunday holds no quotes.
+            F.DCB1.Text = "5"
+            F.MCB2.Text = "1"
+            F.DCB2.Text = "6"
+            F.YCB2.Text = "1985"
+            Assert.Equal({"Error - No quotes for the selected symbols in this time span. Please select another time span."}, Answer(Sub() F.LoadStock2.PerformClick()))
+            Assert.Equal("Status: Incomplete - Fix Errors", F.Panel2.Text)
             F.XCB.Text = ""
             Answer(Sub() F.LoadStock2.PerformClick())
             Assert.Equal("Status: Incomplete - Fix Errors", F.Panel2.Text)
@@ -114,6 +127,28 @@ Public Class PerformTestTests
             F.ClearList.PerformClick()
             F.TC.SelectedTab = F.TabPage0
             Assert.Equal({"Please insert at least 1 symbol into the Active Symbol List. It is currently empty."}, Answer(Sub() F.LoadStock2.PerformClick()))
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
+    ' Two weeks of 1985: the first day, the highest, counts in the price statistics, and the trade
+    ' bought on 01/09 and still open at the end is sold at the last price, $24.51 less the spread:
+    ' 2066 shares * (24.49 - 24.19) - 14 = $605.80.
+    <Fact> Public Sub FirstDayCountsAndOpenTradeIsSoldAtTheLastPrice()
+        Dim F As SQP.Form1 = Start()
+        Try
+            F.Button6.PerformClick()
+            F.ZCB.Text = "1"
+            F.YCB.Text = "5"
+            F.MCB2.Text = "1"
+            F.DCB2.Text = "15"
+            F.YCB2.Text = "1985"
+            F.LoadStock2.PerformClick()
+            Assert.Equal("2", F.Label93.Text)
+            Assert.Equal(2, CInt(F.Label72.Text) + CInt(F.Label74.Text))
+            Assert.StartsWith("$605.80 (01/14/85)", F.Label68.Text)
+            Assert.Equal("$25.00 (01/01/85)", F.Label51.Text)
         Finally
             F.Close()
         End Try

@@ -19,6 +19,15 @@ Public Class SymbolListTests
             Assert.Equal("MSFT", F.ActiveSymbolListView.Items(0).Text)
             Assert.Equal("MSFT", F.SCB2.Text)
             Assert.Equal({"MSFT"}, IO.File.ReadAllLines("ActiveSymbolList.txt"))
+            ' Both make ActiveSymbolList.txt again when it is missing; Default reads 52 lines at most.
+            IO.File.Delete("ActiveSymbolList.txt")
+            F.ClearList.PerformClick()
+            Assert.Empty(IO.File.ReadAllLines("ActiveSymbolList.txt"))
+            IO.File.Delete("ActiveSymbolList.txt")
+            IO.File.WriteAllLines("DefaultSymbolList.txt", Enumerable.Repeat("MSFT", 60))
+            F.DefaultSymbolButton.PerformClick()
+            Assert.Equal(52, F.ActiveSymbolListView.Items.Count)
+            Assert.Equal(52, IO.File.ReadAllLines("ActiveSymbolList.txt").Length)
         Finally
             F.Close()
         End Try
@@ -125,6 +134,13 @@ Public Class SymbolListTests
             Assert.Equal(261, Count("IBM"))
             Assert.False(SQP.DB_Management.CheckDatabaseForSymbolChanges())
             Assert.Equal(261, Count("IBM"))
+            ' A failing UPDATE raises and leaves the files closed for the next call.
+            Write("DSC.pod", {Change("IBM", "IBMY", False)})
+            SQP.Misc.DB.Execute("ALTER TABLE Full RENAME TO Quotes")
+            Assert.ThrowsAny(Of Exception)(Function() SQP.DB_Management.CheckDatabaseForSymbolChanges())
+            SQP.Misc.DB.Execute("ALTER TABLE Quotes RENAME TO Full")
+            Assert.True(SQP.DB_Management.CheckDatabaseForSymbolChanges())
+            Assert.Equal(261, Count("IBMY"))
         Finally
             F.Close()
         End Try
@@ -155,7 +171,7 @@ Public Class SymbolListTests
     End Function
 
     ' Behind the trial: a file fetched over HTTP into a folder, with progress in the status bar;
-    ' False and a message when no server answers.
+    ' False and a message when no server answers or the address is not one it can ask.
     <Fact> Public Sub DownloadSingleFileFetchesOrReports()
         Dim F As SQP.Form1 = Start()
         Dim Folder As String = NewFolder()
@@ -179,6 +195,9 @@ Public Class SymbolListTests
             Server.Stop()
             Dim Result As Boolean = True
             Assert.Single(Answer(Sub() Result = SQP.DB_Management.DownloadSingleFile("MSFT.csv", Folder, "http://127.0.0.1:18734/quotes/")))
+            Assert.False(Result)
+            Result = True
+            Assert.Single(Answer(Sub() Result = SQP.DB_Management.DownloadSingleFile("MSFT.csv", Folder, "nosuch://127.0.0.1/quotes/")))
             Assert.False(Result)
         Finally
             Server.Close()
