@@ -23,7 +23,7 @@ Partial Public Class DialogOptions
     Friend WithEvents TabPageMain As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckRememberTradeSettingsOnStartup As System.Windows.Forms.CheckBox
-    Friend WithEvents TapPageASL As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageASL As System.Windows.Forms.TabPage
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
@@ -63,7 +63,7 @@ Partial Public Class DialogOptions
         Me.CheckShowStats = New System.Windows.Forms.CheckBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.CheckRememberTradeSettingsOnStartup = New System.Windows.Forms.CheckBox
-        Me.TapPageASL = New System.Windows.Forms.TabPage
+        Me.TabPageASL = New System.Windows.Forms.TabPage
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Button1 = New System.Windows.Forms.Button
         Me.TradeLogTabOptions = New System.Windows.Forms.TabPage
@@ -96,7 +96,7 @@ Partial Public Class DialogOptions
         Me.TabPageMain.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
-        Me.TapPageASL.SuspendLayout()
+        Me.TabPageASL.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.TradeLogTabOptions.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
@@ -124,7 +124,7 @@ Partial Public Class DialogOptions
         'TabControl1
         '
         Me.TabControl1.Controls.Add(Me.TabPageMain)
-        Me.TabControl1.Controls.Add(Me.TapPageASL)
+        Me.TabControl1.Controls.Add(Me.TabPageASL)
         Me.TabControl1.Controls.Add(Me.TradeLogTabOptions)
         Me.TabControl1.Location = New System.Drawing.Point(8, 8)
         Me.TabControl1.Name = "TabControl1"
@@ -178,14 +178,14 @@ Partial Public Class DialogOptions
         Me.CheckRememberTradeSettingsOnStartup.TabIndex = 1
         Me.CheckRememberTradeSettingsOnStartup.Text = "Remember Trade Settings on Startup."
         '
-        'TapPageASL
+        'TabPageASL
         '
-        Me.TapPageASL.Controls.Add(Me.GroupBox3)
-        Me.TapPageASL.Location = New System.Drawing.Point(4, 22)
-        Me.TapPageASL.Name = "TapPageASL"
-        Me.TapPageASL.Size = New System.Drawing.Size(320, 278)
-        Me.TapPageASL.TabIndex = 1
-        Me.TapPageASL.Text = "Active Symbol List"
+        Me.TabPageASL.Controls.Add(Me.GroupBox3)
+        Me.TabPageASL.Location = New System.Drawing.Point(4, 22)
+        Me.TabPageASL.Name = "TabPageASL"
+        Me.TabPageASL.Size = New System.Drawing.Size(320, 278)
+        Me.TabPageASL.TabIndex = 1
+        Me.TabPageASL.Text = "Active Symbol List"
         '
         'GroupBox3
         '
@@ -458,7 +458,7 @@ Partial Public Class DialogOptions
         Me.TabPageMain.ResumeLayout(False)
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
-        Me.TapPageASL.ResumeLayout(False)
+        Me.TabPageASL.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
         Me.TradeLogTabOptions.ResumeLayout(False)
         Me.GroupBox5.ResumeLayout(False)

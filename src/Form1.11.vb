@@ -228,7 +228,7 @@ Partial Public Class Form1
         MsgBox("This feature is enabled in the Standard and Pro versions. Please consider upgrading.")
     End Sub
 
-    Private Sub SymbolChange_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckLocalDB.Click
+    Private Sub CheckLocalDB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckLocalDB.Click
         MsgBox("This feature is enabled in the Standard and Pro versions. Please consider upgrading.")
     End Sub
 
@@ -458,23 +458,23 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatLeft.Click
+    Private Sub StatLeft_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatLeft.Click
         LeftStatClick()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatMid.Click
+    Private Sub StatMid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatMid.Click
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatRight.Click
+    Private Sub StatRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatRight.Click
         RightStatClick()
 
     End Sub
 
-    Private Sub Button8_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
         SaveASL()
     End Sub
 
-    Private Sub Button9_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         MsgBox("In the trial version, only the symbol MSFT is activated. The Standard and Pro Versions have more than 5,000 symbols in the database.")
     End Sub

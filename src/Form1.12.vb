@@ -66,13 +66,13 @@ Partial Public Class Form1
     ''' <summary>
     ''' Pressing Enter in a lookup box clicks its button; other keys pass through unchanged.
     ''' </summary>
-    Private Sub DSymbol_TextChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DSymbol.KeyPress
+    Private Sub DSymbol_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DSymbol.KeyPress
         If e.KeyChar = vbCr Then UpdateQuotes.PerformClick()
     End Sub
-    Private Sub LocalTB_TextChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LocalTB.KeyPress
+    Private Sub LocalTB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LocalTB.KeyPress
         If e.KeyChar = vbCr Then CheckLocalDB.PerformClick()
     End Sub
-    Private Sub OnlineTB_TextChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OnlineTB.KeyPress
+    Private Sub OnlineTB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OnlineTB.KeyPress
         If e.KeyChar = vbCr Then CheckOnlineDB.PerformClick()
     End Sub
 
@@ -83,7 +83,7 @@ Partial Public Class Form1
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Me.TC.SelectedTab = Me.TC.TabPages(1)
     End Sub
-    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Me.TC.SelectedTab = Me.TC.TabPages(2)
     End Sub
 

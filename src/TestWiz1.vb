@@ -32,7 +32,7 @@ Public Class TestWiz1
         Me.DialogResult = DialogResult.Cancel
     End Sub
 
-    Private Sub buttonback_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonBack.Click
+    Private Sub ButtonBack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonBack.Click
         Me.DialogResult = DialogResult.Retry
     End Sub
 

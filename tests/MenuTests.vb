@@ -141,7 +141,7 @@ Public Class MenuTests
             Answer(Sub() F.MenuItem8.PerformClick(),
                    Sub(W)
                        DF = W
-                       DF.TabControl1.SelectedTab = DF.TapPageASL
+                       DF.TabControl1.SelectedTab = DF.TabPageASL
                        DF.Button1.PerformClick()
                    End Sub)
             Assert.Equal("MSFT", F.ActiveSymbolListView.Items(0).Text)
