@@ -393,9 +393,9 @@ STEPTHREE:
             If TW1.DialogResult = Windows.Forms.DialogResult.Retry Then
                 GoTo STEPTHREE
             End If
-            ' Yes opens tab index 4 on F1 and ends the wizard without running a test.
+            ' Yes opens the Active Symbol List tab and ends the wizard without running a test.
             If TW1.DialogResult = Windows.Forms.DialogResult.Yes Then
-                F1.TC.SelectedTab = F1.TC.TabPages(4)
+                F1.TC.SelectedTab = F1.TabPage4
                 Exit Sub
             End If
         Catch ex As Exception

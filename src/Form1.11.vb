@@ -425,8 +425,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' Index 4 is the fifth tab page; reordering the tabs changes the target.
-        TC.SelectedTab = TC.TabPages(4)
+        TC.SelectedTab = TabPage4
     End Sub
 
     Private Sub TestWiz2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TestWiz2.Click

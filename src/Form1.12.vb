@@ -76,19 +76,15 @@ Partial Public Class Form1
         If e.KeyChar = vbCr Then CheckOnlineDB.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Tab pages are chosen by index, so reordering the pages in TC changes where these buttons
-    ''' lead.
-    ''' </summary>
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Me.TC.SelectedTab = Me.TC.TabPages(1)
+        Me.TC.SelectedTab = Me.TabPage6
     End Sub
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Me.TC.SelectedTab = Me.TC.TabPages(2)
+        Me.TC.SelectedTab = Me.TabPage3
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Me.TC.SelectedTab = Me.TC.TabPages(3)
+        Me.TC.SelectedTab = Me.TabPage2
     End Sub
 
     ''' <summary>
