@@ -10,7 +10,7 @@ Module Interface_Updates
     ''' <summary>
     ''' ProgressBar.Value throws ArgumentException outside Minimum..Maximum.
     ''' </summary>
-    Sub bar(ByVal i As Long)
+    Sub Bar(ByVal i As Long)
         'Purpose: Increment %Progress bar on form1
         F1.Progress.Value = i
     End Sub
@@ -534,7 +534,7 @@ Module Interface_Updates
         For Each s In F1.Sectors
             F1.SectorBox.Items.Add(s.Name)
         Next
-        F1.SectorBox.Text = F1.Sectors(1).name
+        F1.SectorBox.Text = F1.Sectors(1).Name
     End Sub
     Public Sub DisplaySector()
         'Purpose: just for verification purposes, eg. when the tp3 questionable items come up
@@ -558,7 +558,7 @@ Module Interface_Updates
             MsgBox("Active Symbol List is full (50)", MsgBoxStyle.Exclamation, "Full Active Symbol List")
             Return
         End If
-        For Each s In F1.Sectors.Item(F1.SectorBox.Text).symbols
+        For Each s In F1.Sectors.Item(F1.SectorBox.Text).Symbols
             ' Symbols missing from the database are reported and left out. The rest go to
             ' AddToASL, which also drops duplicates.
             If CheckDBForSymbol(s.ToUpper) = False Then _

@@ -240,7 +240,7 @@ Module Test
     SendChartData()
     SetPanel1("Analysis Complete")
     F1.StatLeft.Enabled = True
-    F1.statMid.Enabled = True
+    F1.StatMid.Enabled = True
     F1.StatRight.Enabled = True
     Return True
   End Function
@@ -898,7 +898,7 @@ Module Test
     F1.Label65.Text = SymbolStats.Item(StatCurrent).DaysDown
     F1.Label59.Text = SymbolStats.Item(StatCurrent).DaysUnchanged
     F1.Label48.Text = SymbolStats.Item(StatCurrent).StartPrice
-    F1.Label49.Text = SymbolStats.Item(StatCurrent).finishprice
+    F1.Label49.Text = SymbolStats.Item(StatCurrent).FinishPrice
     F1.Label51.Text = SymbolStats.Item(StatCurrent).HighPrice
     F1.Label52.Text = SymbolStats.Item(StatCurrent).LowPrice
     F1.Label50.Text = SymbolStats.Item(StatCurrent).AveragePrice
@@ -908,7 +908,7 @@ Module Test
     F1.Label84.Text = SymbolStats.Item(StatCurrent).AveYearlyGrowth
     F1.Label9.Text = SymbolStats.Item(StatCurrent).OverallGrowth
     RObject = SymbolStats.Item(StatCurrent)
-    F1.Label54.Text = RObject.OneDayup
+    F1.Label54.Text = RObject.OneDayUp
     F1.Label60.Text = RObject.OneDayUpPerc
     F1.Label55.Text = RObject.FiveDayUp
     F1.Label61.Text = RObject.FiveDayUpPerc
@@ -933,11 +933,11 @@ Module Test
     Dim I As Integer
     StatNext = StatCurrent
     StatCurrent = StatPrev
-    I = SymbolStats.Item(StatPrev).id
+    I = SymbolStats.Item(StatPrev).ID
     If I = 1 Then
-      StatPrev = SymbolStats.Item(SymbolStats.Count).symbol
+      StatPrev = SymbolStats.Item(SymbolStats.Count).Symbol
     Else
-      StatPrev = SymbolStats.Item(I - 1).symbol
+      StatPrev = SymbolStats.Item(I - 1).Symbol
     End If
     SetStatsLeft()
   End Sub
