@@ -101,7 +101,7 @@ Module Test
   ' Support Classes
   '********************************
   Public Class Year
-    Public a As Integer
+    Public TheYear As Integer
     Public GrowthPercent As Double
   End Class
   Public Class StockDay
@@ -448,14 +448,13 @@ Module Test
   End Sub
   Public Sub SellStocks()
     RCollection = New Collection
-    Dim TSaleAmount As Double, ID As String, T As Trade2, TSymNumVal As Integer
+    Dim TSaleAmount As Double, ID As String, T As Trade2
     For Each T In Trades
       If T.getDaysToHold = 0 Then
         TSaleAmount = T.getShares * (Stocks(SymbolNumbers.Item(T.getSymbol)).CurPrice - Spread) - (Fee * 2)
         Cash += TSaleAmount
         UpdateTradeStats(TSaleAmount, T)
         RCollection.Add(T.GetID)
-        TSymNumVal = SymbolNumbers.Item(T.getSymbol)
         NetWorth -= T.getShares * T.getBuy
         NetWorth += TSaleAmount
         UpdateTradeLogSell(T, TSaleAmount)
@@ -475,8 +474,8 @@ Module Test
     Trades = New Collection
   End Sub
   Public Sub FillQuoteArray()
-    Dim TQuotes As New Hashtable, Query As String
-    Dim TDate2 As String, TDate3 As Date, TPrice As Double, TSym As String
+    Dim Query As String
+    Dim TDateKey As String, TDate As Date, TPrice As Double, TSym As String
     Dim TDataSet As ADODB.Recordset, Results As Object(,)
     Dim Cmd As New ADODB.Command
     Dim RAllData As New Hashtable, RAllDays As New Hashtable
@@ -502,32 +501,31 @@ Module Test
       Exit Sub
     End If
     Results = TDataSet.GetRows
-    RAllData = New Hashtable
     Bar(0)
     For I As Integer = 0 To (Results.Length / 3) - 1
       Bar((100 * I) / (Results.Length / 3))
       TSym = Results.GetValue(0, I)
-      TDate3 = Results.GetValue(1, I)
-      TDate2 = TDate3.ToString
+      TDate = Results.GetValue(1, I)
+      TDateKey = TDate.ToString
       TPrice = Results.GetValue(2, I)
-      If RAllDays.Contains(TDate2) = True Then
-        RAllData.Item(TDate2).Quotes.Add(TSym, TPrice)
+      If RAllDays.Contains(TDateKey) = True Then
+        RAllData.Item(TDateKey).Quotes.Add(TSym, TPrice)
       Else
         TStockDay = New StockDay
-        TStockDay.TheDate = TDate2
+        TStockDay.TheDate = TDateKey
         TStockDay.Quotes = New Hashtable
         TStockDay.Quotes.Add(TSym, TPrice)
-        RAllData.Add(TDate2, TStockDay)
-        RAllDays.Add(TDate2, TDate2)
+        RAllData.Add(TDateKey, TStockDay)
+        RAllDays.Add(TDateKey, TDateKey)
       End If
     Next
     TheData = New Queue
-    TDate3 = StartDate
-    While TDate3 < FinishDate
-      If RAllData.Contains(TDate3.ToString) Then
-        TheData.Enqueue(RAllData.Item(TDate3.ToString))
+    TDate = StartDate
+    While TDate < FinishDate
+      If RAllData.Contains(TDate.ToString) Then
+        TheData.Enqueue(RAllData.Item(TDate.ToString))
       End If
-      TDate3 = TDate3.AddDays(1)
+      TDate = TDate.AddDays(1)
     End While
   End Sub
   ''' <summary>
@@ -611,41 +609,37 @@ Module Test
     Next
   End Sub
   Public Sub SendChartData()
-    Dim TCD2(TheData.Count - 1) As Double, TSD As StockDay, FundsArray(TheData.Count - 1) As Double
+    Dim PriceArray(TheData.Count - 1) As Double, TSD As StockDay, FundsArray(TheData.Count - 1) As Double
     Dim DateArray(TheData.Count - 1) As Date
     Dim I As Int32 = 0, SymCount As Int32
     ChartPriceHigh = 0
     ChartPriceLow = 99999999
     For Each TSD In TheData
-      TCD2(I) = 0
+      PriceArray(I) = 0
       SymCount = 0
-      If I = 220 Then
-        Dim h As Int32
-        h = 1
-      End If
       For J As Int32 = 0 To NumOfSymbols - 1
         If TSD.Quotes.Contains(Symbols(J)) = True Then
-          TCD2(I) += TSD.Quotes.Item(Symbols(J)) / Stocks(J).HighPrice
+          PriceArray(I) += TSD.Quotes.Item(Symbols(J)) / Stocks(J).HighPrice
           SymCount += 1
         End If
       Next
-      TCD2(I) = TCD2(I) * 100
-      TCD2(I) = TCD2(I) / SymCount
-      If TCD2(I) < ChartPriceLow Then
-        ChartPriceLow = TCD2(I)
+      PriceArray(I) = PriceArray(I) * 100
+      PriceArray(I) = PriceArray(I) / SymCount
+      If PriceArray(I) < ChartPriceLow Then
+        ChartPriceLow = PriceArray(I)
       End If
-      If TCD2(I) > ChartPriceHigh Then
-        ChartPriceHigh = TCD2(I)
+      If PriceArray(I) > ChartPriceHigh Then
+        ChartPriceHigh = PriceArray(I)
       End If
       DateArray(I) = TSD.TheDate
       FundsArray(I) = TSD.CurrentFunds
       I += 1
     Next
     If FundsArray(0) = 0 Then FundsArray(0) = FundsArray(1)
-    SetChart1(TCD2, DateArray, FundsArray, FundHigh, FundLow, ChartPriceLow, ChartPriceHigh)
+    SetChart1(PriceArray, DateArray, FundsArray, FundHigh, FundLow, ChartPriceLow, ChartPriceHigh)
   End Sub
   Public Sub UpdateTradeLogBuy(ByVal i As Integer, ByVal Shares As Integer)
-    Dim TRein As System.Windows.Forms.ListViewItem.ListViewSubItem
+    Dim TSubItem As System.Windows.Forms.ListViewItem.ListViewSubItem
     AILV("Buy")
     ASILV(F1.LV.Items.Count - 1, Symbols(i))
     ASILV(F1.LV.Items.Count - 1, SD.TheDate.ToString("MM/dd/yy"))
@@ -670,26 +664,26 @@ Module Test
     F1.LV.Items(F1.LV.Items.Count - 1).UseItemStyleForSubItems = False
     If (F1.LV.Items.Count - 1) Mod 2 = 1 Then
       ' Odd trade
-      For Each TRein In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
-        TRein.BackColor = F1.TradeLogColor1
+      For Each TSubItem In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
+        TSubItem.BackColor = F1.TradeLogColor1
       Next
       F1.LV.Items(F1.LV.Items.Count - 1).SubItems(4).ForeColor = F1.TradeLogColor3
     Else
       ' Even trade
-      For Each TRein In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
-        TRein.BackColor = F1.TradeLogColor1b
+      For Each TSubItem In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
+        TSubItem.BackColor = F1.TradeLogColor1b
       Next
       F1.LV.Items(F1.LV.Items.Count - 1).SubItems(4).ForeColor = F1.TradeLogColor3
     End If
   End Sub
   Public Sub UpdateTradeLogSell(ByRef TT As Trade2, ByVal SaleAmount As Double)
-    Dim TRein As System.Windows.Forms.ListViewItem.ListViewSubItem
+    Dim TSubItem As System.Windows.Forms.ListViewItem.ListViewSubItem
     Dim TSymNumVal As Integer
     TSymNumVal = SymbolNumbers.Item(TT.getSymbol)
-    Dim BuyPrice As Double
-    BuyPrice = TT.getShares * TT.getBuy
+    Dim BuyTotal As Double
+    BuyTotal = TT.getShares * TT.getBuy
     Dim Difference As Double
-    Difference = SaleAmount - BuyPrice
+    Difference = SaleAmount - BuyTotal
     AILV("Sell")
     With F1.LV.Items
       ASILV(.Count - 1, TT.getSymbol)
@@ -698,7 +692,7 @@ Module Test
       ASILV(.Count - 1, FormatPercent((Stocks(TSymNumVal).CurPrice - TT.getBuy) / TT.getBuy, , , TriState.False))
       ASILV(.Count - 1, " ")
       ASILV(.Count - 1, TT.getShares)
-      ASILV(.Count - 1, FormatCurrency(SaleAmount - (TT.getShares * TT.getBuy), , , TriState.False))
+      ASILV(.Count - 1, FormatCurrency(Difference, , , TriState.False))
       If Difference >= 0 Then
         F1.LV.Items.Item(.Count - 1).SubItems(7).ForeColor = F1.TradeLogColor5
       Else
@@ -709,14 +703,14 @@ Module Test
       F1.LV.Items(F1.LV.Items.Count - 1).UseItemStyleForSubItems = False
       If (F1.LV.Items.Count - 1) Mod 2 = 1 Then
         ' Odd trade
-        For Each TRein In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
-          TRein.BackColor = F1.TradeLogColor2
+        For Each TSubItem In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
+          TSubItem.BackColor = F1.TradeLogColor2
         Next
         F1.LV.Items(F1.LV.Items.Count - 1).SubItems(4).ForeColor = F1.TradeLogColor4
       Else
         ' Even trade
-        For Each TRein In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
-          TRein.BackColor = F1.TradeLogColor2b
+        For Each TSubItem In F1.LV.Items(F1.LV.Items.Count - 1).SubItems
+          TSubItem.BackColor = F1.TradeLogColor2b
         Next
         F1.LV.Items(F1.LV.Items.Count - 1).SubItems(4).ForeColor = F1.TradeLogColor4
       End If
@@ -744,11 +738,11 @@ Module Test
   End Sub
   Public Sub GenerateSymbolStats()
     SymbolStats = New Collection
-    Dim T As New StockStats, TCount As Double, AveY As Double, IAveY As Integer, IY As Integer
+    Dim T As StockStats, TGrowth As Double, AveY As Double, IWorstY As Integer, IBestY As Integer
     Dim BestY As Double, WorstY As Double, TT As Year
     Dim i As Integer, a As Integer
-    Dim c As Integer, d As Integer, f As Double
-    Dim g As Integer, sy As Double, fy As Double, st As Integer
+    Dim TDaysDown As Integer, TDaysUp As Integer, TADVTotal As Double
+    Dim TDaysUnchanged As Integer, TFinishTotal As Double, TStartTotal As Double, TADVDays As Integer
     For i = 0 To NumOfSymbols - 1
       T = New StockStats
       T.Symbol = Symbols(i)
@@ -775,34 +769,34 @@ Module Test
       End If
       T.ID = i + 1
       BestY = -99999999
-      IY = 0
+      IBestY = 0
       WorstY = 99999999
-      IAveY = 0
+      IWorstY = 0
       AveY = 0
       If Stocks(i).Initialized = True Then
         If Stocks(i).Years.Count = 0 Then
-          TCount = (Stocks(i).FinishPrice - Stocks(i).StartPrice) / Stocks(i).StartPrice
-          T.AveYearlyGrowth = FormatPercent(TCount)
-          T.BestYearlyGrowth = FormatPercent(TCount) & " (" & Stocks(i).StartDate.Year & ")"
-          T.WorstYearlyGrowth = FormatPercent(TCount) & " (" & Stocks(i).StartDate.Year & ")"
-          T.OverallGrowth = FormatPercent(TCount)
+          TGrowth = (Stocks(i).FinishPrice - Stocks(i).StartPrice) / Stocks(i).StartPrice
+          T.AveYearlyGrowth = FormatPercent(TGrowth)
+          T.BestYearlyGrowth = FormatPercent(TGrowth) & " (" & Stocks(i).StartDate.Year & ")"
+          T.WorstYearlyGrowth = FormatPercent(TGrowth) & " (" & Stocks(i).StartDate.Year & ")"
+          T.OverallGrowth = FormatPercent(TGrowth)
         Else
           ' The last year has no new year after it, so it is added here.
           AddYearInfo(Stocks(i))
           For Each TT In Stocks(i).Years
             If TT.GrowthPercent > BestY Then
               BestY = TT.GrowthPercent
-              IY = TT.a
+              IBestY = TT.TheYear
             End If
             If TT.GrowthPercent < WorstY Then
               WorstY = TT.GrowthPercent
-              IAveY = TT.a
+              IWorstY = TT.TheYear
             End If
             AveY += TT.GrowthPercent
           Next
           T.AveYearlyGrowth = FormatPercent(AveY / Stocks(i).Years.Count)
-          T.BestYearlyGrowth = FormatPercent(BestY) & " (" & IY & ")"
-          T.WorstYearlyGrowth = FormatPercent(WorstY) & " (" & IAveY & ")"
+          T.BestYearlyGrowth = FormatPercent(BestY) & " (" & IBestY & ")"
+          T.WorstYearlyGrowth = FormatPercent(WorstY) & " (" & IWorstY & ")"
           T.OverallGrowth = FormatPercent((Stocks(i).FinishPrice - Stocks(i).StartPrice) / Stocks(i).StartPrice)
         End If
       Else
@@ -835,32 +829,32 @@ Module Test
     If SymbolStats.Count > 1 Then
       T = New StockStats
       T.Symbol = "ALL*"
-      c = 0
-      d = 0
-      g = 0
-      fy = 0
-      sy = 0
-      f = 0
-      st = 0
+      TDaysDown = 0
+      TDaysUp = 0
+      TDaysUnchanged = 0
+      TStartTotal = 0
+      TFinishTotal = 0
+      TADVTotal = 0
+      TADVDays = 0
       For a = 0 To NumOfSymbols - 1
-        fy += Stocks(a).StartPrice
-        sy += Stocks(a).FinishPrice
-        c += Stocks(a).TotalDaysDown
-        d += Stocks(a).TotalDaysUp
-        f += Stocks(a).ADVTotal
-        st += Stocks(a).ADVDays
-        g += Stocks(a).TotalDaysUnchanged
+        TStartTotal += Stocks(a).StartPrice
+        TFinishTotal += Stocks(a).FinishPrice
+        TDaysDown += Stocks(a).TotalDaysDown
+        TDaysUp += Stocks(a).TotalDaysUp
+        TADVTotal += Stocks(a).ADVTotal
+        TADVDays += Stocks(a).ADVDays
+        TDaysUnchanged += Stocks(a).TotalDaysUnchanged
       Next
       T.ID = SymbolStats.Count + 1
-      T.DaysDown = c
-      T.DaysUp = d
-      T.DaysUnchanged = g
-      T.StartPrice = fy
-      T.FinishPrice = sy
+      T.DaysDown = TDaysDown
+      T.DaysUp = TDaysUp
+      T.DaysUnchanged = TDaysUnchanged
+      T.StartPrice = TStartTotal
+      T.FinishPrice = TFinishTotal
       T.HighPrice = FormatCurrency(TotalPriceHigh) & " (" & TotalPriceHighDate.ToString("MM/dd/yy") & ")"
       T.LowPrice = FormatCurrency(TotalPriceLow) & " (" & TotalPriceLowDate.ToString("MM/dd/yy") & ")"
       T.AveragePrice = FormatCurrency(TotalPrice / TotalPriceDays)
-      T.ADV = FormatPercent(f / st)
+      T.ADV = FormatPercent(TADVTotal / TADVDays)
       T.OverallGrowth = FormatPercent((CDbl(T.FinishPrice) - CDbl(T.StartPrice)) / CDbl(T.StartPrice))
       SymbolStats.Add(T, T.Symbol)
     End If
@@ -1068,49 +1062,49 @@ Module Test
   End Sub
   Public Sub AddYearInfo(ByRef SI As StockInfo)
     Dim TY As New Year
-    TY.a = SI.Year
+    TY.TheYear = SI.Year
     TY.GrowthPercent = (SI.CurPrice - SI.YearStartPrice) / SI.YearStartPrice
-    SI.Years.Add(TY, TY.a)
+    SI.Years.Add(TY, TY.TheYear)
   End Sub
   Public Sub CheckSymbolStreaks(ByRef S As StockInfo)
-    Dim TM As Double, TF As Double, TFP As Double, TMP As Double
-    TM = S.CurPrice - S.DFive
-    TF = S.CurPrice - S.PrevPrice
-    TFP = TM / S.DFive
-    TMP = TF / S.PrevPrice
+    Dim TFiveMoney As Double, TOneMoney As Double, TFivePercent As Double, TOnePercent As Double
+    TFiveMoney = S.CurPrice - S.DFive
+    TOneMoney = S.CurPrice - S.PrevPrice
+    TFivePercent = TFiveMoney / S.DFive
+    TOnePercent = TOneMoney / S.PrevPrice
     If S.DFive <> -1 Then
-      If TM > S.FiveBestMoney Then
-        S.FiveBestMoney = TM
+      If TFiveMoney > S.FiveBestMoney Then
+        S.FiveBestMoney = TFiveMoney
         S.FiveBestMoneyDate = SD.TheDate
       End If
-      If TM < S.FiveWorstMoney Then
-        S.FiveWorstMoney = TM
+      If TFiveMoney < S.FiveWorstMoney Then
+        S.FiveWorstMoney = TFiveMoney
         S.FiveWorstMoneyDate = SD.TheDate
       End If
-      If TFP > S.FiveBestPercent Then
-        S.FiveBestPercent = TFP
+      If TFivePercent > S.FiveBestPercent Then
+        S.FiveBestPercent = TFivePercent
         S.FiveBestPercentDate = SD.TheDate
       End If
-      If TFP < S.FiveWorstPercent Then
-        S.FiveWorstPercent = TFP
+      If TFivePercent < S.FiveWorstPercent Then
+        S.FiveWorstPercent = TFivePercent
         S.FiveWorstPercentDate = SD.TheDate
       End If
     End If ' Day back end of range has not yet been established
     If S.DOne <> -1 Then
-      If TF > S.OneBestMoney Then
-        S.OneBestMoney = TF
+      If TOneMoney > S.OneBestMoney Then
+        S.OneBestMoney = TOneMoney
         S.OneBestMoneyDate = SD.TheDate
       End If
-      If TF < S.OneWorstMoney Then
-        S.OneWorstMoney = TF
+      If TOneMoney < S.OneWorstMoney Then
+        S.OneWorstMoney = TOneMoney
         S.OneWorstMoneyDate = SD.TheDate
       End If
-      If TMP > S.OneBestPercent Then
-        S.OneBestPercent = TMP
+      If TOnePercent > S.OneBestPercent Then
+        S.OneBestPercent = TOnePercent
         S.OneBestPercentDate = SD.TheDate
       End If
-      If TMP < S.OneWorstPercent Then
-        S.OneWorstPercent = TMP
+      If TOnePercent < S.OneWorstPercent Then
+        S.OneWorstPercent = TOnePercent
         S.OneWorstPercentDate = SD.TheDate
       End If
     End If
