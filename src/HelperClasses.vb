@@ -22,7 +22,7 @@ Module HelperClasses
     ' --------------------------------------------------------
     Public Class Trade2
         Private shares As Integer
-        Private b As Double
+        Private BuyPrice As Double
         Private DaysHeld As Integer
         Private DaysToHold As Integer
         Private symbol As String
@@ -30,20 +30,20 @@ Module HelperClasses
 
         Public Function initialize()
             ' ID is left as it was, so a reused object keeps its old ID until Buy.
-            b = 0
+            BuyPrice = 0
             shares = 0
             symbol = ""
             DaysToHold = 0
             DaysHeld = 0
         End Function
 
-        Public Function Buy(ByVal start As Double, ByVal s As Integer, ByVal Str As String, ByVal DaysH As Integer, ByVal pID As String)
-            symbol = Str
+        Public Function Buy(ByVal pBuyPrice As Double, ByVal pShares As Integer, ByVal pSymbol As String, ByVal pDaysToHold As Integer, ByVal pID As String)
+            symbol = pSymbol
             ID = pID
-            b = start
-            shares = s
+            BuyPrice = pBuyPrice
+            shares = pShares
             DaysHeld = 0
-            DaysToHold = DaysH
+            DaysToHold = pDaysToHold
         End Function
 
         Public Function GetID() As String
@@ -54,13 +54,13 @@ Module HelperClasses
             getShares = shares
         End Function
 
-        Public Function setEqualTo(ByVal xxx As Trade2)
-            b = xxx.getBuy()
-            shares = xxx.getShares()
-            symbol = xxx.symbol
-            ID = xxx.ID
-            DaysToHold = xxx.DaysToHold
-            DaysHeld = xxx.DaysHeld
+        Public Function setEqualTo(ByVal Other As Trade2)
+            BuyPrice = Other.getBuy()
+            shares = Other.getShares()
+            symbol = Other.symbol
+            ID = Other.ID
+            DaysToHold = Other.DaysToHold
+            DaysHeld = Other.DaysHeld
         End Function
 
         Public Function Bump()
@@ -72,7 +72,7 @@ Module HelperClasses
 
         Public Function getChange(ByVal SellPrice As Double) As Double
             ' The change is per share, not times shares: bought at 10 and sold at 12.5 gives 2.5.
-            getChange = SellPrice - b
+            getChange = SellPrice - BuyPrice
         End Function
 
         Public Function getDaysToHold() As Integer
@@ -84,7 +84,7 @@ Module HelperClasses
         End Function
 
         Public Function getBuy() As Double
-            getBuy = b
+            getBuy = BuyPrice
         End Function
 
 
@@ -143,20 +143,20 @@ Module HelperClasses
 
         End Function
 
-        Public Function Remove(ByVal int As Integer) As Trade2
+        Public Function Remove(ByVal Index As Integer) As Trade2
 
 
             Dim holder As New Trade2
             Dim i As Integer
 
-            ' Copy the trade out before the shift overwrites its slot. int must lie between base
+            ' Copy the trade out before the shift overwrites its slot. Index must lie between base
             ' and head.
-            holder.setEqualTo(ar(int))
+            holder.setEqualTo(ar(Index))
 
             ' Later trades move down by value, and the old last slot keeps a duplicate until the
             ' next ADD replaces it. Example: with head 3, Remove(2) sets ar(2) to the old ar(3)
             ' and head to 2.
-            For i = int To head - 1
+            For i = Index To head - 1
                 ar(i).setEqualTo(ar(i + 1))
             Next
 
@@ -182,9 +182,9 @@ Module HelperClasses
             getAmount = amount
         End Function
 
-        Public Function getDaysHeld(ByVal xx As Integer) As Integer
+        Public Function getDaysHeld(ByVal Index As Integer) As Integer
 
-            getDaysHeld = ar(xx).getDaysHeld()
+            getDaysHeld = ar(Index).getDaysHeld()
 
         End Function
 
@@ -198,7 +198,7 @@ Module HelperClasses
             For i = base To head
                 ' There is one tab-split line per trade: index, shares@price, symbol, DH days held
                 ' and DTH days left. An empty list gives "".
-                pstr = pstr + CStr(i) + Chr(9) + CStr(ar(i).getShares) + "@" + CStr(FormatCurrency(ar(i).getBuy)) + Chr(9) + ar(i).getSymbol() + Chr(9) + "DH:" + CStr(ar(i).getDaysHeld()) + Chr(9) + "DTH:" + CStr(ar(i).getDaysToHold()) + vbCrLf
+                pstr = pstr + CStr(i) + vbTab + CStr(ar(i).getShares) + "@" + CStr(FormatCurrency(ar(i).getBuy)) + vbTab + ar(i).getSymbol() + vbTab + "DH:" + CStr(ar(i).getDaysHeld()) + vbTab + "DTH:" + CStr(ar(i).getDaysToHold()) + vbCrLf
 
             Next
 
@@ -224,7 +224,7 @@ Module HelperClasses
         End Sub
 
         ' load the string and divide it's length by the divisor 1
-        Public Function load(ByVal str As String, ByVal strdiv1 As String)
+        Public Function load(ByVal str As String, ByVal strdiv As String)
 
             ' Tokens are stored from index 1 and at most 50 fit. A later load resets total but not
             ' tokens, so only 1 to GetTotal hold the current split.
@@ -232,7 +232,6 @@ Module HelperClasses
             Dim i As Integer = 1
             Dim k As Integer = 0
             Dim divloc(50) As Integer
-            Dim strdiv As String = strdiv1
 
             For i = 0 To 49
                 divloc(i) = 0

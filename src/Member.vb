@@ -3,17 +3,17 @@ Public Class Member
     Dim price As Double
     Dim ddate As DateTime
 
-    Public Function load(ByVal str1 As Double, ByVal str2 As DateTime)
-        price = str1
-        ddate = str2
+    Public Function load(ByVal pPrice As Double, ByVal pDate As DateTime)
+        price = pPrice
+        ddate = pDate
     End Function
 
     ''' <summary>
-    ''' Copies both fields from xxx; if xxx is Nothing the call throws before either field changes.
+    ''' Copies both fields from Other; if Other is Nothing the call throws before either field changes.
     ''' </summary>
-    Public Function setEqualTo(ByVal xxx As Member)
-        price = xxx.getPrice
-        ddate = xxx.getDate
+    Public Function setEqualTo(ByVal Other As Member)
+        price = Other.getPrice
+        ddate = Other.getDate
     End Function
 
 
