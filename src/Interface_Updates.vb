@@ -58,9 +58,8 @@ Module Interface_Updates
         'Preconditions: Parr(): array of price data, Darr() array of dates
         'Postconditions: Hides chart 'c1, draws the first line number (min 300) days onto the chart
         F1.C1.Hide()
-        Dim Size, percent As Integer
+        Dim percent As Integer
         Dim PriceHigh As Double
-        Dim Daysinterval As Integer
         Dim CurrentDay As Integer
         Dim ch As Integer
         Dim i As Integer
@@ -75,11 +74,10 @@ Module Interface_Updates
         If max >= 300 Then 'to display max of 300 data points
             F1.Panel2.Text = "Status: Loading Chart" : F1.C1.RowCount = 300
             Daypercentage = max / 300 : F1.Panel2.Text = "Status: Populating Chart"
-            Size = Int(F1.Size.Width / 100)
             F1.C1.ColumnCount = 2 : F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerTick = 30
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerLabel = 1 : F1.C1.ShowLegend = True
             F1.C1.Plot.SeriesCollection(2).LegendText = "Price"
-            percent = 1 : i = 1 : ch = 0 : Daysinterval = (max) / 5 : F1.C1.DataGrid.InitializeLabels()
+            percent = 1 : i = 1 : ch = 0 : F1.C1.DataGrid.InitializeLabels()
             CurrentDay = 0 : Dim Marr(11) As String ' max/30
             While i <= 300
                 ' Downsamples to 300 rows: a row is written only when ch reaches its bucket. ch
@@ -108,11 +106,10 @@ Module Interface_Updates
             F1.Panel2.Text = "Status: Preparing CHart" : F1.C1.DataGrid.RandomDataFill()
             F1.Panel2.Text = "Status: Loading Chart" : F1.C1.RowCount = max + 1
             F1.Panel2.Text = "Status: Populating Chart"
-            Size = Int(F1.Size.Width / 100)
             F1.C1.ColumnCount = 2
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerTick = max / 10
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerLabel = max / 10
-            F1.C1.ShowLegend = True : F1.C1.Plot.SeriesCollection(2).LegendText = "Price" : i = 1 : ch = 0 : Daysinterval = (max) / 5 : F1.C1.DataGrid.InitializeLabels()
+            F1.C1.ShowLegend = True : F1.C1.Plot.SeriesCollection(2).LegendText = "Price" : i = 1 : ch = 0 : F1.C1.DataGrid.InitializeLabels()
             While ch <= max
                 F1.C1.DataGrid.SetData(ch + 1, 1, Parr(ch), 0)
                 F1.C1.DataGrid.RowLabel(ch + 1, 1) = Darr(ch)
@@ -142,9 +139,8 @@ Module Interface_Updates
         'preconditions: Parr is the price vector, Darr is the data vector, Tarr is the total funds vector, funds high, funds low
         'post conditions: chart is drawn
         F1.C1.Hide()
-        Dim Size, percent As Integer
+        Dim percent As Integer
         Dim PriceHigh As Double
-        Dim Daysinterval As Integer
         Dim CurrentDay As Integer
         Dim ch As Integer
         Dim dhpoints(300) As Long 'key arr is of size 300
@@ -153,7 +149,7 @@ Module Interface_Updates
         Dim max As Long = Parr.GetUpperBound(0)
         PriceHigh = CDbl(F1.Label51.Text)
         Dim Daypercentage As Double
-        Dim y As Integer : Dim maxpos, onepos As Integer
+        Dim y As Integer : Dim onepos As Integer
         '--- create Fundsymax as 5% higher than the max/low, but divisible by 5000----
         Dim fundperp As Double
         Dim FundsLimit, minfundsdiff As Double
@@ -186,17 +182,15 @@ Module Interface_Updates
         End If
         If max >= 300 Then 'to display max of 300 data points
             F1.Panel2.Text = "Status: Loading Chart"
-            If F1.C1.RowCount <> 300 Then F1.C1.RowCount = 300
             F1.C1.RowCount = 300
             Daypercentage = max / 300 : F1.Panel2.Text = "Status: Populating Chart"
-            Size = Int(F1.Size.Width / 100)
             F1.C1.ColumnCount = 2 'CHART WONT TAKE MORE THAN 5 data FIELDS - ALTER DATA SO THAT ONLY 4 IN FORMS DATABASE CAN BE USED
             F1.C1.Plot.SeriesCollection(3).Position.Hidden = False 'makes the chart visible
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerTick = 30
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerLabel = 1
             F1.C1.ShowLegend = True
             F1.C1.Plot.SeriesCollection(2).LegendText = "Price"
-            i = 1 : ch = 1 : y = 0 : Daysinterval = (max) / 5 : F1.C1.DataGrid.InitializeLabels()
+            i = 1 : ch = 1 : y = 0 : F1.C1.DataGrid.InitializeLabels()
             CurrentDay = 0 : Dim Marr(11) As String 'key arr
             While i < 301
                 ' For each of the 300 rows, picks the first source index whose scaled position
@@ -242,14 +236,13 @@ Module Interface_Updates
         Else
             F1.Panel2.Text = "Status: Loading Chart" : F1.C1.RowCount = max + 1
             F1.Panel2.Text = "Status: Populating Chart"
-            Size = Int(F1.Size.Width / 100)
             F1.C1.ColumnCount = 2  'CHART WONT TAKE MORE THAN 5 data FIELDS - ALTER DATA SO THAT ONLY 4 IN FORMS DATABASE CAN BE USED
             F1.C1.Plot.SeriesCollection(3).Position.Hidden = False 'makes the chart visible
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerTick = max / 10
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerLabel = max / 10
             F1.C1.ShowLegend = True
             F1.C1.Plot.SeriesCollection(2).LegendText = "Price"
-            i = 1 : ch = 0 : Daysinterval = (max) / 5 : F1.C1.DataGrid.InitializeLabels()
+            i = 1 : ch = 0 : F1.C1.DataGrid.InitializeLabels()
             While ch <= max
                 onepos = ((Tarr(ch) - 1000000) * fundperp) + Yinterval
                 If onepos < 0 Then onepos = 0
@@ -321,17 +314,15 @@ Module Interface_Updates
         'preconditions: Parr is the price vector, Darr is the data vector, Tarr is the total funds vector, funds high, funds low,price low, price high
         'post conditions: chart is drawn
         F1.C1.Hide()
-        Dim Size, percent As Integer
-        Dim Daysinterval As Integer
+        Dim percent As Integer
         Dim CurrentDay As Integer
         Dim ch As Integer
         Dim dhpoints(300) As Long 'key arr is of size 300
         Dim i As Integer
         Dim Yinterval As Double
         Dim max As Long = Parr.GetUpperBound(0)
-        PriceHigh = PriceHigh
         Dim Daypercentage As Double
-        Dim y As Integer : Dim maxpos, onepos As Integer
+        Dim y As Integer : Dim onepos As Integer
         '--- create Fundsymax as 5% higher than the max/low, but divisible by 5000----
         Dim fundperp As Double
         Dim FundsLimit, minfundsdiff As Double
@@ -354,17 +345,15 @@ Module Interface_Updates
         End If
         If max >= 300 Then 'to display max of 300 data points
             F1.Panel2.Text = "Status: Loading Chart"
-            If F1.C1.RowCount <> 300 Then F1.C1.RowCount = 300
             F1.C1.RowCount = 300
             Daypercentage = max / 300 : F1.Panel2.Text = "Status: Populating Chart"
-            Size = Int(F1.Size.Width / 100)
             F1.C1.ColumnCount = 2 'CHART WONT TAKE MORE THAN 5 data FIELDS - ALTER DATA SO THAT ONLY 4 IN FORMS DATABASE CAN BE USED
             F1.C1.Plot.SeriesCollection(3).Position.Hidden = False 'makes the chart visible
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerTick = 30
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerLabel = 1
             F1.C1.ShowLegend = True
             F1.C1.Plot.SeriesCollection(2).LegendText = "Price"
-            i = 1 : ch = 1 : y = 0 : Daysinterval = (max) / 5 : F1.C1.DataGrid.InitializeLabels()
+            i = 1 : ch = 1 : y = 0 : F1.C1.DataGrid.InitializeLabels()
             CurrentDay = 0 : Dim Marr(11) As String 'key arr
             While i < 301
                 If Int(y / Daypercentage) + 1 >= i Then
@@ -398,14 +387,13 @@ Module Interface_Updates
         Else
             F1.Panel2.Text = "Status: Loading Chart" : F1.C1.RowCount = max + 1
             F1.Panel2.Text = "Status: Populating Chart"
-            Size = Int(F1.Size.Width / 100)
             F1.C1.ColumnCount = 2  'CHART WONT TAKE MORE THAN 5 data FIELDS - ALTER DATA SO THAT ONLY 4 IN FORMS DATABASE CAN BE USED
             F1.C1.Plot.SeriesCollection(3).Position.Hidden = False 'makes the chart visible
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerTick = max / 10
             F1.C1.Plot.Axis(VtChAxisId.VtChAxisIdX).CategoryScale.DivisionsPerLabel = max / 10
             F1.C1.ShowLegend = True
             F1.C1.Plot.SeriesCollection(2).LegendText = "Price"
-            i = 1 : ch = 0 : Daysinterval = (max) / 5 : F1.C1.DataGrid.InitializeLabels()
+            i = 1 : ch = 0 : F1.C1.DataGrid.InitializeLabels()
             While ch <= max
                 onepos = ((Tarr(ch) - 1000000) * fundperp) + Yinterval
                 If onepos < 0 Then onepos = 0
@@ -447,19 +435,19 @@ Module Interface_Updates
         'flag: spool out after checking for empty first symbol: warms up form with blanks as first chart symbol
         Dim WasEmpty As Boolean = False 'OLD BOOL FOR sortedlist.aspx
         Dim q As Integer
-        Dim MyItem, Myitem2 As System.Windows.Forms.ListViewItem, k As Integer
+        Dim MyItem As System.Windows.Forms.ListViewItem
         Dim s As String 'use for multiple 1 time instances.
         Dim ff As Scripting.FileSystemObject
         Dim j As Integer = 0 'count variable
-        Dim ww(maxsl) As String 'collect symbols in as symbol array
-        Dim ZZ2 As New HelperClasses.Stoken  'used for filtering symbols
-        'first load the preexisting symblist into ww
+        Dim Symbols(maxsl) As String 'collect symbols in as symbol array
+        Dim Tokens As New HelperClasses.Stoken  'used for filtering symbols
+        'first load the preexisting symblist into Symbols
         While Not EOF(1)
-            ww(j) = LineInput(1)
+            Symbols(j) = LineInput(1)
             ' WriteLine below wraps each symbol in double quotes, so each line is split on the
             ' quote to recover the bare symbol.
-            ZZ2.load(ww(j), """")  '"PASS NAME : SYMBOLS" requires "
-            ww(j) = ZZ2.GetToken(1)
+            Tokens.load(Symbols(j), """")  '"PASS NAME : SYMBOLS" requires "
+            Symbols(j) = Tokens.GetToken(1)
             j += 1
         End While
         FileClose(1)
@@ -467,16 +455,16 @@ Module Interface_Updates
         q = 0
         If UseStringCollection Then
             For Each s In TheCollection
-                ' Stops once 50 symbols are stored, leaving spare slots in ww. The message and
+                ' Stops once 50 symbols are stored, leaving spare slots in Symbols. The message and
                 ' Exit For both run only when the list is full.
                 If j = maxsl - 1 Then MsgBox("ERROR: Active Symbol List is Full (50).", MsgBoxStyle.Critical, "Error") : Exit For
-                ww(j) = s : q = 0 '+1 req for window like qcl
+                Symbols(j) = s : q = 0 '+1 req for window like qcl
                 While q < j
                     ' In a single-line If, everything after Then runs only on a match. A
                     ' duplicate, compared without case, blanks the new slot and lowers j, so the
                     ' next symbol reuses that slot.
-                    If ww(q).ToUpper = ww(j).ToUpper Then _
-                        ww(j) = "" : j -= 1 : If Report Then MsgBox("Error: Duplicate Symbol, No Action Taken: " & ww(q) & ".", MsgBoxStyle.Exclamation, "Duplicate Symbol")
+                    If Symbols(q).ToUpper = Symbols(j).ToUpper Then _
+                        Symbols(j) = "" : j -= 1 : If Report Then MsgBox("Error: Duplicate Symbol, No Action Taken: " & Symbols(q) & ".", MsgBoxStyle.Exclamation, "Duplicate Symbol")
                     q += 1
                 End While
                 j += 1
@@ -484,32 +472,32 @@ Module Interface_Updates
         Else
             For Each MyItem In F1.CompleteSymbolList.SelectedItems
                 If j = maxsl - 1 Then MsgBox("ERROR: Active Symbol List is Full (50)", MsgBoxStyle.Critical, "Error") : Exit For
-                ww(j) = MyItem.Text : q = 0
+                Symbols(j) = MyItem.Text : q = 0
                 While q < j
-                    If ww(q).ToUpper = ww(j).ToUpper Then _
-                            ww(j) = "" : j -= 1 : If Report Then MsgBox("Error: Duplicate Symbol, No Action Taken: " & ww(q) & ".", MsgBoxStyle.Exclamation, "Duplicate Symbol")
+                    If Symbols(q).ToUpper = Symbols(j).ToUpper Then _
+                            Symbols(j) = "" : j -= 1 : If Report Then MsgBox("Error: Duplicate Symbol, No Action Taken: " & Symbols(q) & ".", MsgBoxStyle.Exclamation, "Duplicate Symbol")
                     q += 1
                 End While
                 j += 1 ' remove old symbollist recreate app with new symbols (remove "")
             Next
         End If
         ' Unused slots are Nothing, which sorts ahead of any symbol.
-        Array.Sort(ww)
-        ' j becomes the last index, so ww2 holds exactly the stored symbols.
-        j -= 1 : Dim ww2(j) As String
+        Array.Sort(Symbols)
+        ' j becomes the last index, so SortedSymbols holds exactly the stored symbols.
+        j -= 1 : Dim SortedSymbols(j) As String
         q = maxsl
-        ' Copies entries from the top down into ww2, keeping the sorted order. VB treats Nothing
-        ' as equal to "", so both unused and blanked slots are skipped.
+        ' Copies entries from the top down into SortedSymbols, keeping the sorted order. VB treats
+        ' Nothing as equal to "", so both unused and blanked slots are skipped.
         While q >= 0 'get rid of empty entries - but sort them first
-            If ww(q) <> "" Then ww2(j) = ww(q) : j -= 1
+            If Symbols(q) <> "" Then SortedSymbols(j) = Symbols(q) : j -= 1
             q -= 1
         End While
         ''add sorted to listview
         F1.ActiveSymbolListView.Clear()
         F1.ActiveSymbolListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {F1.ActiveSymbolColumn})
         F1.SCB2.Items.Clear()
-        For q = 0 To ww2.Length - 1
-            F1.ActiveSymbolListView.Items.Add(ww2(q)) : F1.SCB2.Items.Add(ww2(q))
+        For q = 0 To SortedSymbols.Length - 1
+            F1.ActiveSymbolListView.Items.Add(SortedSymbols(q)) : F1.SCB2.Items.Add(SortedSymbols(q))
         Next
         ' "(blank)" remains only when the list ends up empty. Otherwise the next line shows the
         ' first symbol.
@@ -520,8 +508,8 @@ Module Interface_Updates
         ' The file is deleted and then rewritten in sorted order.
         ff.DeleteFile("ActiveSymbolList.txt", False)
         FileOpen(1, "ActiveSymbolList.txt", OpenMode.Output)
-        For q = 0 To ww2.Length - 1
-            WriteLine(1, ww2(q))
+        For q = 0 To SortedSymbols.Length - 1
+            WriteLine(1, SortedSymbols(q))
         Next
         FileClose(1)
         Return True
