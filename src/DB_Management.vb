@@ -12,11 +12,9 @@ Module DB_Management
 
 
         Dim byteContent(1000) As Byte
-        Dim byteSymbol(1) As Byte
         Dim ErrorOccured As Boolean = False
         Dim TotalFileSize As Long
         Dim TotalBytesRead As Integer
-        Dim StringSymbol As String
 
         Dim fso As New Scripting.FileSystemObject
         ' The old file is deleted first because FileMode.OpenOrCreate does not truncate, so a
@@ -27,15 +25,15 @@ Module DB_Management
 
         Dim BytesRead As Long
         Dim WriteStream As New System.IO.FileStream(DestinationDirectory & "\" & filename, FileMode.OpenOrCreate)
-        Dim RequestURL As System.Net.WebRequest
+        Dim Request As System.Net.WebRequest
 
         Try
-            RequestURL = System.Net.WebRequest.Create(UrlDirectory & filename)
+            Request = System.Net.WebRequest.Create(UrlDirectory & filename)
 
-            Dim ReadStream As System.IO.Stream = RequestURL.GetResponse().GetResponseStream
+            Dim ReadStream As System.IO.Stream = Request.GetResponse().GetResponseStream
             ' ContentLength is -1 when the server sends no length, and the status text then shows
             ' that.
-            TotalFileSize = RequestURL.GetResponse().ContentLength
+            TotalFileSize = Request.GetResponse().ContentLength
 
             Do
                 BytesRead = ReadStream.Read(byteContent, 0, 1000)
@@ -45,8 +43,6 @@ Module DB_Management
                 ' reads.
                 F1.Panel2.Text = "Download: " & TotalBytesRead & "/" & TotalFileSize & " bytes"
                 WriteStream.Write(byteContent, 0, BytesRead)
-
-                StringSymbol = StringSymbol & System.Text.Encoding.UTF8.GetString(byteContent)
 
             Loop While BytesRead <> 0
 
@@ -63,7 +59,7 @@ Module DB_Management
             WriteStream.Close()
             Return False
         Else
-            RequestURL.GetResponse.Close()
+            Request.GetResponse.Close()
             WriteStream.Close()
             Return True
         End If

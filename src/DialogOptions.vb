@@ -65,10 +65,7 @@ Partial Public Class DialogOptions
 
         ColorDialog1.Color = F1.TradeLogColor1
         ColorDialog1.FullOpen = True
-        ' ShowDialog's result is kept as its integer value; comparing it with OK still works.
-        Dim rtn As Integer = ColorDialog1.ShowDialog
-
-        If rtn = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             chosenColor = ColorDialog1.Color
             ' Saved as the signed ARGB integer, with alpha in the top byte.
@@ -86,9 +83,7 @@ Partial Public Class DialogOptions
 
         ColorDialog1.Color = F1.TradeLogColor2
         ColorDialog1.FullOpen = True
-        Dim rtn As Integer = ColorDialog1.ShowDialog
-
-        If rtn = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             chosenColor = ColorDialog1.Color
             SqpCFG("TradeLogColor2", chosenColor.ToArgb)
@@ -106,9 +101,7 @@ Partial Public Class DialogOptions
 
         ColorDialog1.Color = F1.TradeLogColor3
         ColorDialog1.FullOpen = True
-        Dim rtn As Integer = ColorDialog1.ShowDialog
-
-        If rtn = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             chosenColor = ColorDialog1.Color
             SqpCFG("TradeLogColor3", chosenColor.ToArgb)
@@ -125,9 +118,7 @@ Partial Public Class DialogOptions
 
         ColorDialog1.Color = F1.TradeLogColor4
         ColorDialog1.FullOpen = True
-        Dim rtn As Integer = ColorDialog1.ShowDialog
-
-        If rtn = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             chosenColor = ColorDialog1.Color
             SqpCFG("TradeLogColor4", chosenColor.ToArgb)
@@ -144,9 +135,7 @@ Partial Public Class DialogOptions
 
         ColorDialog1.Color = F1.TradeLogColor5
         ColorDialog1.FullOpen = True
-        Dim rtn As Integer = ColorDialog1.ShowDialog
-
-        If rtn = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             chosenColor = ColorDialog1.Color
             SqpCFG("TradeLogColor5", chosenColor.ToArgb)
@@ -163,9 +152,7 @@ Partial Public Class DialogOptions
 
         ColorDialog1.Color = F1.TradeLogColor6
         ColorDialog1.FullOpen = True
-        Dim rtn As Integer = ColorDialog1.ShowDialog
-
-        If rtn = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             chosenColor = ColorDialog1.Color
             SqpCFG("TradeLogColor6", chosenColor.ToArgb)
@@ -183,38 +170,38 @@ Partial Public Class DialogOptions
         TempC = Color.FromArgb(255, 248, 248, 251)
         ' This is an opaque colour, so the stored value is negative: 255, 248, 248, 251 gives
         ' -460549.
-        SqpCFG("TradeLogColor1", "" & TempC.ToArgb)
+        SqpCFG("TradeLogColor1", TempC.ToArgb)
         F1.TradeLogColor1 = TempC
         ' The "b" shade adds 4 to each channel, so 248, 248, 251 becomes 252, 252, 255. A default
         ' channel above 251 would go past 255 and make FromArgb throw.
-        F1.TradeLogColor1b = Color.FromArgb(CByte(TempC.R) + 4, CByte(TempC.G) + 4, CByte(TempC.B) + 4)
+        F1.TradeLogColor1b = Color.FromArgb(TempC.R + 4, TempC.G + 4, TempC.B + 4)
         GColor1.BackColor = TempC
-        GColor1Label.Text = CByte(TempC.R) & ", " & CByte(TempC.G) & ", " & CByte(TempC.B)
+        GColor1Label.Text = TempC.R & ", " & TempC.G & ", " & TempC.B
 
         TempC = Color.FromArgb(255, 251, 248, 248)
-        SqpCFG("TradeLogColor2", "" & TempC.ToArgb)
+        SqpCFG("TradeLogColor2", TempC.ToArgb)
         F1.TradeLogColor2 = TempC
-        F1.TradeLogColor2b = Color.FromArgb(CByte(TempC.R) + 4, CByte(TempC.G) + 4, CByte(TempC.B) + 4)
+        F1.TradeLogColor2b = Color.FromArgb(TempC.R + 4, TempC.G + 4, TempC.B + 4)
         GColor2.BackColor = TempC
-        GColor2Label.Text = CByte(TempC.R) & ", " & CByte(TempC.G) & ", " & CByte(TempC.B)
+        GColor2Label.Text = TempC.R & ", " & TempC.G & ", " & TempC.B
 
         TempC = Color.FromArgb(255, 255, 0, 0)
-        SqpCFG("TradeLogColor3", "" & TempC.ToArgb)
+        SqpCFG("TradeLogColor3", TempC.ToArgb)
         F1.TradeLogColor3 = TempC
         GColor3.ForeColor = TempC
 
         TempC = Color.FromArgb(255, 0, 0, 255)
-        SqpCFG("TradeLogColor4", "" & TempC.ToArgb)
+        SqpCFG("TradeLogColor4", TempC.ToArgb)
         F1.TradeLogColor4 = TempC
         GColor4.ForeColor = TempC
 
         TempC = Color.Green
-        SqpCFG("TradeLogColor5", "" & TempC.ToArgb)
+        SqpCFG("TradeLogColor5", TempC.ToArgb)
         F1.TradeLogColor5 = TempC
         GColor5.ForeColor = TempC
 
         TempC = Color.FromArgb(255, 255, 0, 0)
-        SqpCFG("TradeLogColor6", "" & TempC.ToArgb)
+        SqpCFG("TradeLogColor6", TempC.ToArgb)
         F1.TradeLogColor6 = TempC
         GColor6.ForeColor = TempC
 

@@ -15,14 +15,14 @@ Module Engine
         Dim strContent As String
         Dim tokens() As String
         Dim strSCBItem As String
-        Dim ASL As String = CommandLineArgs(1)
+        Dim strSettings As String = CommandLineArgs(1)
         Dim strOut As String = CommandLineArgs(2)
         Dim TMT As HelperClasses.MoneyManagementType
         Dim SymCount As Integer
 
         ' File numbers 9 and 10 stay open until the end of this method, so no other code may use
         ' them while it runs.
-        FileOpen(9, ASL, OpenMode.Input)
+        FileOpen(9, strSettings, OpenMode.Input)
         FileOpen(10, strOut, OpenMode.Output)
 
         strContent = LineInput(9)                   'X
@@ -66,8 +66,8 @@ Module Engine
             TMT = HelperClasses.MoneyManagementType.Million
         End If
 
-        'ASL inside ASL file
-        strContent = LineInput(9)                   'ASL in ASL file
+        'ASL inside settings file
+        strContent = LineInput(9)                   'ASL in settings file
         tokens = Split(strContent, ":")
         LoadASL(False, tokens(1))
         strContent = LineInput(9)                   'Maxout

@@ -6,7 +6,7 @@ Module ErrorChecking
     ''' False is returned.
     ''' </summary>
     Public Function TestForError(ByVal sy As Integer, ByVal fy As Integer, ByVal sd As Integer, ByVal fd As Integer, ByVal sm As Integer, ByVal fm As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal Z As Integer) As Boolean
-        Dim BC1 As Object = True
+        Dim BC1 As Boolean = True
         ' A negative test count fails without showing a message.
         If F1.TestNum < 0 Then
             BC1 = False

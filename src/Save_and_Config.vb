@@ -19,7 +19,6 @@ Module Save_and_Config
                 FileOpen(2, "DefaultSymbolList.txt", OpenMode.Input)
             End If
         End If
-        Dim ST As New HelperClasses.Stoken
         Dim X As Integer = 0
         ' Holds at most 52 lines, indices 0 to 51; lines after those are not read.
         Dim Strings(51) As String
@@ -75,7 +74,6 @@ Module Save_and_Config
     End Sub
 #End Region
     Public Sub FileOpen_(ByVal FileName As String)
-        Dim E As EventArgs
         With F1
             Dim T As New IO.StreamReader(New IO.FileStream(FileName, IO.FileMode.Open))
             Dim I As Integer
@@ -126,7 +124,6 @@ Module Save_and_Config
             Dim SCBC As Integer = CInt(S1(1))
 
             Dim STR As String
-            Dim R As New Panel
 
             ' Empties the list first, then each symbol is entered through SymbolText and the same
             ' handler as a manual add.
@@ -134,14 +131,13 @@ Module Save_and_Config
             For I = 1 To SCBC
                 STR = T.ReadLine
                 .SymbolText.Text = STR
-                .Button1_Click(R, E)
+                .Button1_Click(Nothing, EventArgs.Empty)
             Next
             T.Close()
 
         End With
-        Dim SS As New Object
         ' Loading settings immediately runs a test with the restored values.
-        Engine.PerformTest(SS)
+        Engine.PerformTest(Nothing)
     End Sub
     Public Sub SetCFG()
         ' Falls back to "(blank)" when the key is missing or there are no symbols. The value comes
